@@ -1,0 +1,15 @@
+using System.Activities;
+using System.Collections.Generic;
+
+namespace Debugging
+{
+    public partial class Main : System.Activities.Activity
+    {
+        internal Dictionary<object, string> IdRefDictionary { get; set; }
+        private object Init(object node, string idRef)
+        {
+            IdRefDictionary.Add(node, idRef);
+            return node;
+        }
+    }
+}
