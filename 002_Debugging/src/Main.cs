@@ -5,6 +5,12 @@ namespace Debugging
 {
     public partial class Main : System.Activities.Activity
     {
+        public Main()
+        {
+            IdRefDictionary = new Dictionary<object, string>();
+            Init(this, "Main_1");
+        }
+
         internal Dictionary<object, string> IdRefDictionary { get; set; }
         private object Init(object node, string idRef)
         {
